@@ -26,8 +26,17 @@ Partial Public Class Form1d
     Friend WithEvents CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpeakSettingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
+    Dim cn2 As OleDbConnection
+    Dim cmd2 As OleDbCommand
+    Dim dr2 As OleDbDataReader
+    Dim cn5 As OleDbConnection
+    Dim cmd5 As OleDbCommand
+    Dim dr5 As OleDbDataReader
+    Dim MousedownName As String
+    Dim MouseX As Integer
+    Dim MouseY As Integer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MenuStrip1.BackColor = Color.Transparent
         TextBox4h.Visible = False
         TextBox3e.Visible = False
@@ -390,6 +399,30 @@ Partial Public Class Form1d
         MouseY = Cursor.Position.Y - pnl.Location.Y
 
         pnl.Cursor = Cursors.Hand
+    End Sub
+
+    Private Sub Panel1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim pnl As Panel = CType(sender, Panel)
+        ' Only the panel that took the MouseDown follows the cursor, keeping its grab point.
+        If pnl.Name = MousedownName Then
+            pnl.Location = New Point(Cursor.Position.X - MouseX, Cursor.Position.Y - MouseY)
+        End If
+    End Sub
+
+    Private Sub Panel1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim pnl As Panel = CType(sender, Panel)
+        MousedownName = ""
+        pnl.Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Fills Speak Setting with the rates that SpeechSynthesizer.Rate takes; the designer's "-1"
+    ''' stays the starting choice.
+    ''' </summary>
+    Sub speakspeed()
+        For rate As Integer = -10 To 10
+            ToolStripComboBox1.Items.Add(rate.ToString())
+        Next
     End Sub
 
    
