@@ -416,6 +416,51 @@ Partial Public Class Form1d
     End Sub
 
     ''' <summary>
+    ''' A key of the Hindi keyboard adds its caption to TextBox2 without the spaces around it (the
+    ''' leading space on some captions only lets a vowel sign show on the key); the change runs the
+    ''' Hindi search.
+    ''' </summary>
+    Private Sub HindiKey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, _
+        Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, _
+        Button13.Click, Button14.Click, Button15.Click, Button16.Click, Button17.Click, Button18.Click, _
+        Button19.Click, Button20.Click, Button21.Click, Button22.Click, Button23.Click, Button24.Click, _
+        Button25.Click, Button26.Click, Button27.Click, Button28.Click, Button29.Click, Button30.Click, _
+        Button31.Click, Button32.Click, Button33.Click, Button34.Click, Button35.Click, Button36.Click, _
+        Button37.Click, Button38.Click, Button39.Click, Button40.Click, Button41.Click, Button42.Click, _
+        Button43.Click, Button44.Click, Button45.Click, Button46.Click, Button47.Click, Button48.Click, _
+        Button49.Click, Button50.Click, Button51.Click, Button52.Click, Button53.Click, Button54.Click, _
+        Button55.Click, Button56.Click, Button57.Click, Button58.Click, Button59.Click, Button60.Click, _
+        Button61.Click, Button62.Click, Button63.Click, Button64.Click, Button65.Click, Button66.Click, _
+        Button67.Click, Button68.Click, Button69.Click, Button70.Click, Button71.Click, Button72.Click, _
+        Button73.Click, Button74.Click, Button75.Click, Button76.Click, Button77.Click, Button78.Click, _
+        Button79.Click, Button80.Click, Button81.Click, Button82.Click, Button83.Click, Button84.Click, _
+        Button85.Click, Button86.Click, Button87.Click, Button88.Click, Button89.Click, Button90.Click, _
+        Button91.Click, Button92.Click, Button94.Click, Button95.Click, Button96.Click, Button97.Click, _
+        Button98.Click, Button99.Click, Button100.Click
+        TextBox2.Text = TextBox2.Text & CType(sender, Button).Text.Trim()
+    End Sub
+
+    Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button93.Click
+        If TextBox2.Text <> "" Then
+            TextBox2.Text = TextBox2.Text.Remove(TextBox2.Text.Length - 1)
+        End If
+    End Sub
+
+    Private Sub Button102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button102.Click
+        TextBox2.Text = ""
+    End Sub
+
+    Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button101.Click
+        Panel1.Visible = False
+    End Sub
+
+    Private Sub HindiKeybordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HindiKeybordToolStripMenuItem.Click, PictureBox1.Click
+        Panel1.Visible = True
+        Panel1.BringToFront()
+    End Sub
+
+    ''' <summary>
     ''' Fills Speak Setting with the rates that SpeechSynthesizer.Rate takes; the designer's "-1"
     ''' stays the starting choice.
     ''' </summary>
