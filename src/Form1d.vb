@@ -461,6 +461,19 @@ Partial Public Class Form1d
     End Sub
 
     ''' <summary>
+    ''' The sound icon speaks the word picked in ListBox1 at the rate picked in Speak Setting.
+    ''' </summary>
+    Private Sub CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CToolStripMenuItem.Click
+        Dim speaker As New SpeechSynthesizer
+        speaker.Rate = CInt(ToolStripComboBox1.Text)
+        speaker.Speak(ListBox1.Text)
+    End Sub
+
+    Private Sub ShortCutKeyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShortCutKeyToolStripMenuItem.Click
+        shortcut.Show()
+    End Sub
+
+    ''' <summary>
     ''' Fills Speak Setting with the rates that SpeechSynthesizer.Rate takes; the designer's "-1"
     ''' stays the starting choice.
     ''' </summary>

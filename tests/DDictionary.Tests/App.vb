@@ -40,6 +40,20 @@ Friend Module App
         GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {args})
     End Sub
 
+    ''' <summary>
+    ''' Puts a program of the given name first on PATH that writes its arguments, one call a line, to
+    ''' the file whose path it returns.
+    ''' </summary>
+    Function Fake(ByVal program As String) As String
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Dim script = Path.Combine(folder, program)
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$*"" >> """ & script & ".log""" & vbLf)
+        Microsoft.VisualBasic.Shell("chmod +x " & script, AppWinStyle.Hide, True)
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return script & ".log"
+    End Function
+
     Function All(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(All(c)))
     End Function
