@@ -26,6 +26,7 @@ Partial Public Class Form1d
     Friend WithEvents CToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpeakSettingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
+
     Dim cn2 As OleDbConnection
     Dim cmd2 As OleDbCommand
     Dim dr2 As OleDbDataReader

@@ -22,12 +22,15 @@ Friend Module App
         WhenModal(Sub(box) All(box).OfType(Of TextBox).First().Text = text)
     End Sub
 
+    Private ReadOnly Answered As New HashSet(Of Form)
+
     ''' <summary>Lets answer fill in the next modal dialog that opens, then presses its OK.</summary>
     Sub WhenModal(ByVal answer As Action(Of Form))
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
+                                   Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso Not Answered.Contains(f))
                                    If dialog Is Nothing Then Exit Sub
+                                   Answered.Add(dialog)
                                    timer.Dispose()
                                    answer(dialog)
                                    All(dialog).OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()

@@ -8,9 +8,26 @@ Public Class LookUpTests
     End Sub
 
     <Fact>
+    Public Sub StartWithoutTheDictionaryReportsItForBothProvidersAndMakesNoFile()
+        Dim dictionary = Path.Combine(Application.StartupPath, "dictionary.mdb")
+        File.Delete(dictionary)
+        Dim reports = 0
+        WhenModal(Sub(box) reports += 1)
+        WhenModal(Sub(box) reports += 1)
+        Using form As New DDictionary.Form1d()
+            form.Show()
+            Assert.Equal(2, reports)
+            Assert.Empty(form.ListBox1.Items)
+            Assert.False(File.Exists(dictionary))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EnglishLookUpShowsTheHindiMeaning()
         Using form = Start()
             form.TextBox1.Text = "ca"
+            Assert.Equal({"cat", "cap"}, Items(form.ListBox1))
+            form.TextBox1.Text = ""
             Assert.Equal({"cat", "cap"}, Items(form.ListBox1))
             form.ListBox1.SelectedIndex = 1
             form.ListBox1.SelectedIndex = 0
