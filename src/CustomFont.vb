@@ -16,11 +16,11 @@ Friend Module CustomFont
         Try
             _pfc = New PrivateFontCollection()
             ' AddMemoryFont takes a pointer, so the resource bytes are copied into unmanaged
-            ' memory first.
+            ' memory first. The collection reads that memory for as long as its fonts are used,
+            ' so it is never freed.
             Dim data As IntPtr = Marshal.AllocCoTaskMem(My.Resources.k010.Length)
             Marshal.Copy(My.Resources.k010, 0, data, My.Resources.k010.Length)
             _pfc.AddMemoryFont(data, My.Resources.k010.Length)
-            Marshal.FreeCoTaskMem(data)
         Catch ex As Exception
         End Try
     End Sub

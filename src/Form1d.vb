@@ -183,12 +183,14 @@ Partial Public Class Form1d
                 ' The entry number shown for an English word comes from column ID1, not ID.
                 TextBox3.Text = "ID Number : " & dr2("ID1")
             End While
-            dr2.Close()
-            cn2.Close()
 
 
         Catch ex As Exception
 
+        Finally
+            ' Closed on a failure too, so that no reader or connection is left open.
+            If dr2 IsNot Nothing Then dr2.Close()
+            cn2.Close()
         End Try
       
     End Sub
@@ -288,14 +290,14 @@ Partial Public Class Form1d
 
             End If
         Catch ex As Exception
-            ' On any failure the same search is run once more with the same provider. A second
-            ' failure is ignored.
+            ' On any failure the same search is run once more with ACE 12.0. A second failure is
+            ' ignored.
             Try
                 TextBox3e.Visible = True
                 TextBox4h.Visible = False
                 If TextBox2.Text <> "" Then
 
-                    cn4h = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Application.StartupPath + "\dictionary.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+                    cn4h = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + Application.StartupPath + "\dictionary.mdb;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
                     cmd4h = New OleDbCommand("select ID,Deschindi from Table1 where Deschindi LIKE ?", cn4h)
                     cmd4h.Parameters.AddWithValue("?", TextBox2.Text & "%")
 
@@ -336,10 +338,11 @@ Partial Public Class Form1d
                 TextBox3e.Text = dr5("Word")
                 TextBox3.Text = "ID Number : " & dr5("ID")
             End While
-            dr5.Close()
-            cn5.Close()
         Catch ex As Exception
 
+        Finally
+            If dr5 IsNot Nothing Then dr5.Close()
+            cn5.Close()
         End Try
     End Sub
 

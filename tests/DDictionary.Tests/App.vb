@@ -13,6 +13,20 @@ Friend Module App
         Return form
     End Function
 
+    ''' <summary>
+    ''' Runs SQL on the dictionary as another program would; it gives up after a second if the
+    ''' dictionary is locked.
+    ''' </summary>
+    Sub Execute(ByVal sql As String)
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Application.StartupPath, "dictionary.mdb") & ";Default Timeout=1")
+            connection.Open()
+            Using command = connection.CreateCommand()
+                command.CommandText = sql
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
     Function Items(ByVal list As ListBox) As String()
         Return list.Items.Cast(Of Object).Select(Function(item) list.GetItemText(item)).ToArray()
     End Function

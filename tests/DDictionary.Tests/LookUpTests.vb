@@ -33,6 +33,10 @@ Public Class LookUpTests
             form.ListBox1.SelectedIndex = 0
             Assert.Equal("fcYyh", form.TextBox4h.Text)
             Assert.Equal("ID Number : 1", form.TextBox3.Text)
+            ' A word with no meaning leaves the dictionary free to be written.
+            Execute("insert into Table1 (ID1, Word) values (6, 'dog')")
+            form.TextBox1.Text = "do"
+            Execute("update Table1 set Deschindi = 'dqRrk' where Word = 'dog'")
         End Using
     End Sub
 
@@ -44,6 +48,10 @@ Public Class LookUpTests
             form.ListBox2.SelectedIndex = 0
             Assert.Equal("water", form.TextBox3e.Text)
             Assert.Equal("ID Number : 3", form.TextBox3.Text)
+            ' A meaning with no word leaves the dictionary free to be written.
+            Execute("insert into Table1 (ID1, Deschindi) values (6, 'dqRrk')")
+            form.TextBox2.Text = "dq"
+            Execute("update Table1 set Word = 'dog' where ID1 = 6")
         End Using
     End Sub
 
